@@ -1,0 +1,6 @@
+CREATE TABLE TESTTABLE1 (
+    ID serial PRIMARY KEY,
+    TABLE1FIELD1 text,
+    TABLE1FIELD2 text,
+    TABLE1FIELD3 text
+);
