@@ -19,6 +19,14 @@ Public Class Form1
 
     End Sub
 
+    ' Mono's BindingNavigator does not read its position box, so Enter there moves to the typed position.
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        Dim position As Integer
+        If e.KeyCode = System.Windows.Forms.Keys.Enter AndAlso Integer.TryParse(Me.BindingNavigatorPositionItem.Text, position) Then
+            Me.TESTTABLE1BindingSource.Position = position - 1
+        End If
+    End Sub
+
     Private Sub TESTTABLE1BindingNavigator_RefreshItems(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TESTTABLE1BindingNavigator.RefreshItems
 
     End Sub

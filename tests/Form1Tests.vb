@@ -57,7 +57,10 @@ Public Class Form1Tests
             Assert.Equal(0, form.TESTTABLE1DataGridView.CurrentCell.RowIndex)
             form.BindingNavigatorMoveNextItem.PerformClick()
             Assert.Equal(1, form.TESTTABLE1DataGridView.CurrentCell.RowIndex)
-            Assert.Equal("2", form.BindingNavigatorPositionItem.Text)
+            'Enter in the position box, as a key press raises it.
+            form.BindingNavigatorPositionItem.Text = "3"
+            GetType(ToolStripControlHost).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.BindingNavigatorPositionItem, New Object() {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal(2, form.TESTTABLE1DataGridView.CurrentCell.RowIndex)
         End Using
     End Sub
 
