@@ -70,6 +70,7 @@ Public Class Form1Tests
         Using form As WindowsApplication1.Form1 = OpenForm()
             form.BindingNavigatorAddNewItem.PerformClick()
             Dim grid As DataGridView = form.TESTTABLE1DataGridView
+            'Mono leaves the current cell on the old row after Add new, so click into the new one.
             grid.CurrentCell = grid(1, 1)
             For column As Integer = 1 To 3
                 grid(column, 1).Value = "new " & column
